@@ -2,6 +2,35 @@
 Partial Public Class clientTableAdapter
     Inherits Global.System.ComponentModel.Component
     
+    Private _adapter As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+    
+    Private _connection As Global.MySql.Data.MySqlClient.MySqlConnection
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private ReadOnly Property Adapter() As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+        Get
+            If (Me._adapter Is Nothing) Then
+                Me.InitAdapter
+            End If
+            Return Me._adapter
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Property Connection() As Global.MySql.Data.MySqlClient.MySqlConnection
+        Get
+            Return Me._connection
+        End Get
+        Set
+            Me._connection = value
+            If (Not (Me._adapter) Is Nothing) Then
+                Me._adapter.DeleteCommand.Connection = value
+                Me._adapter.InsertCommand.Connection = value
+                Me._adapter.UpdateCommand.Connection = value
+            End If
+        End Set
+    End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitAdapter()
         Me._adapter = New Global.MySql.Data.MySqlClient.MySqlDataAdapter()
