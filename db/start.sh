@@ -4,7 +4,7 @@
 # A server that already answers on that port is left alone.
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
-data=${CITRUS_DB_DATA:-${TMPDIR:-/tmp}/citrus-mariadb}
+data=/tmp/citrus-mariadb
 socket=$data/mariadb.sock
 export PATH=$PATH:/usr/sbin
 
