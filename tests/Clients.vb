@@ -9,6 +9,13 @@ Friend Module Clients
         Return connection
     End Function
 
+    ' A clientTableAdapter handed this connection, as its callers make one.
+    Public Function AdapterOn(connection As MySqlConnection) As clientTableAdapter
+        Dim adapter As New clientTableAdapter()
+        adapter.Connection = connection
+        Return adapter
+    End Function
+
     ' The client row with this idclient, or Nothing.
     Public Function Row(connection As MySqlConnection, idclient As UInteger) As Data.DataRow
         Dim table As New Data.DataTable()

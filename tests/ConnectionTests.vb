@@ -2,8 +2,7 @@ Public Class ConnectionTests
     <Fact>
     Public Sub InsertAndUpdate_LeaveAnOpenConnectionOpen()
         Using connection As MySqlConnection = Open()
-            Dim adapter As New clientTableAdapter()
-            adapter.Connection = connection
+            Dim adapter As clientTableAdapter = AdapterOn(connection)
             Dim original As Object() = Values(NewCode(), 1)
             Dim idclient As UInteger = Inserted(adapter, original)
             Assert.Equal(Data.ConnectionState.Open, connection.State)
@@ -15,8 +14,7 @@ Public Class ConnectionTests
     <Fact>
     Public Sub InsertAndUpdate_CloseAClosedConnectionAgain_AlsoWhenTheStatementFails()
         Using connection As MySqlConnection = Open()
-            Dim adapter As New clientTableAdapter()
-            adapter.Connection = connection
+            Dim adapter As clientTableAdapter = AdapterOn(connection)
             Dim original As Object() = Values(NewCode(), 1)
             Dim idclient As UInteger = Inserted(adapter, original)
             connection.Close()

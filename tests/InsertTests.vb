@@ -2,8 +2,7 @@ Public Class InsertTests
     <Fact>
     Public Sub Insert_StoresEachValueInItsColumn()
         Using connection As MySqlConnection = Open()
-            Dim adapter As New clientTableAdapter()
-            adapter.Connection = connection
+            Dim adapter As clientTableAdapter = AdapterOn(connection)
             Dim values As Object() = Clients.Values(NewCode(), 1)
             values(Slot("client_category")) = Nothing
             values(Slot("employee_id")) = ""
@@ -16,8 +15,7 @@ Public Class InsertTests
     <Fact>
     Public Sub Insert_WithoutClientCodeOrAccountName_ThrowsAndWritesNoRow()
         Using connection As MySqlConnection = Open()
-            Dim adapter As New clientTableAdapter()
-            adapter.Connection = connection
+            Dim adapter As clientTableAdapter = AdapterOn(connection)
             Dim code As String = NewCode()
             Dim values As Object() = Clients.Values(code, 1)
             values(Slot("client_code")) = Nothing

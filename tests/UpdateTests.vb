@@ -2,8 +2,7 @@ Public Class UpdateTests
     <Fact>
     Public Sub Update_ByItsOriginals_WritesTheNewValues()
         Using connection As MySqlConnection = Open()
-            Dim adapter As New clientTableAdapter()
-            adapter.Connection = connection
+            Dim adapter As clientTableAdapter = AdapterOn(connection)
             Dim original As Object() = Values(NewCode(), 1)
             Dim idclient As UInteger = Inserted(adapter, original)
             Dim changed As Object() = Values(NewCode(), 50)
@@ -16,8 +15,7 @@ Public Class UpdateTests
     <Fact>
     Public Sub Update_WhenTheRowChangedSinceItWasRead_ReturnsZeroAndLeavesTheRow()
         Using connection As MySqlConnection = Open()
-            Dim adapter As New clientTableAdapter()
-            adapter.Connection = connection
+            Dim adapter As clientTableAdapter = AdapterOn(connection)
             Dim original As Object() = Values(NewCode(), 1)
             Dim idclient As UInteger = Inserted(adapter, original)
             Dim stale As Object() = original.Clone()
@@ -36,8 +34,7 @@ Public Class UpdateTests
     <Fact>
     Public Sub Update_MatchesANullColumnOnlyByANothingOriginal()
         Using connection As MySqlConnection = Open()
-            Dim adapter As New clientTableAdapter()
-            adapter.Connection = connection
+            Dim adapter As clientTableAdapter = AdapterOn(connection)
             Dim original As Object() = Values(NewCode(), 1)
             original(Slot("client_category")) = Nothing
             original(Slot("withvehicle")) = Nothing
@@ -55,8 +52,7 @@ Public Class UpdateTests
     <Fact>
     Public Sub Update_WithoutClientCodeOrAccountName_ThrowsAndChangesNoRow()
         Using connection As MySqlConnection = Open()
-            Dim adapter As New clientTableAdapter()
-            adapter.Connection = connection
+            Dim adapter As clientTableAdapter = AdapterOn(connection)
             Dim original As Object() = Values(NewCode(), 1)
             Dim idclient As UInteger = Inserted(adapter, original)
             For Each column As String In {"client_code", "account_name"}
