@@ -16,14 +16,14 @@ Friend Module Clients
         Return adapter
     End Function
 
-    ' The client row with this idclient, or Nothing.
+    ' The client row with this idclient.
     Public Function Row(connection As MySqlConnection, idclient As UInteger) As Data.DataRow
         Dim table As New Data.DataTable()
         Using command As New MySqlCommand("SELECT * FROM client WHERE idclient = @idclient", connection)
             command.Parameters.AddWithValue("@idclient", idclient)
             table.Load(command.ExecuteReader())
         End Using
-        Return If(table.Rows.Count = 0, Nothing, table.Rows(0))
+        Return table.Rows(0)
     End Function
 
     Public Function Count(connection As MySqlConnection, column As String, value As String) As Long
